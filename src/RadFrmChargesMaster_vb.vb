@@ -80,7 +80,7 @@ Public Class RadFrmChargesMaster_vb
     End Sub
 
     Private Sub RadBtnSave_Click(sender As Object, e As EventArgs) Handles RadBtnSave.Click
-        If IsAllFieldsEntered(New String() {"RadTxtID", "RadTxtChargeName"}) Then
+        If IsAllFieldsEntered(New String() {Me.RadTxtID.Text, Me.RadTxtChargeName.Text}) Then
             Save_Update_VendorMaster()
         End If
     End Sub

@@ -32,6 +32,7 @@ Partial Class RadFrmHome_vb
         Dim RadTreeNode7 As Telerik.WinControls.UI.RadTreeNode = New Telerik.WinControls.UI.RadTreeNode()
         Dim RadTreeNode8 As Telerik.WinControls.UI.RadTreeNode = New Telerik.WinControls.UI.RadTreeNode()
         Dim RadTreeNode9 As Telerik.WinControls.UI.RadTreeNode = New Telerik.WinControls.UI.RadTreeNode()
+        Dim RadTreeNode10 As Telerik.WinControls.UI.RadTreeNode = New Telerik.WinControls.UI.RadTreeNode()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(RadFrmHome_vb))
         Me.RadDock1 = New Telerik.WinControls.UI.Docking.RadDock()
         Me.ToolWindow1 = New Telerik.WinControls.UI.Docking.ToolWindow()
@@ -137,7 +138,11 @@ Partial Class RadFrmHome_vb
         RadTreeNode9.ImageKey = "waybill24.png"
         RadTreeNode9.Name = "NodeWAYBILLENTRY"
         RadTreeNode9.Text = "WAY BILL ENTRY"
-        RadTreeNode7.Nodes.AddRange(New Telerik.WinControls.UI.RadTreeNode() {RadTreeNode8, RadTreeNode9})
+        RadTreeNode10.Image = CType(resources.GetObject("RadTreeNode10.Image"), System.Drawing.Image)
+        RadTreeNode10.ImageKey = "Inv24.png"
+        RadTreeNode10.Name = "NodeVendorInvoices"
+        RadTreeNode10.Text = "VENDOR INVOICES"
+        RadTreeNode7.Nodes.AddRange(New Telerik.WinControls.UI.RadTreeNode() {RadTreeNode8, RadTreeNode9, RadTreeNode10})
         RadTreeNode7.Text = "TRANSACTIONS"
         Me.RadTreeMenu.Nodes.AddRange(New Telerik.WinControls.UI.RadTreeNode() {RadTreeNode1, RadTreeNode2, RadTreeNode7})
         Me.RadTreeMenu.RightToLeft = System.Windows.Forms.RightToLeft.No

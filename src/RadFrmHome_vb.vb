@@ -18,6 +18,8 @@ Public Class RadFrmHome_vb
                         Load_ChildForms(RadFrmUnitMaster, "", "", "")
                     Case "NodeWAYBILLENTRY"
                         Load_ChildForms(RadFrmWayBillEntry, "", "", "")
+                    Case "NodeVendorInvoices"
+                        Load_ChildForms(RadFrmVendorInvoices_vb, "", "", "")
                 End Select
 
             End If

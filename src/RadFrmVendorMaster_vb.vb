@@ -72,7 +72,7 @@ Public Class RadFrmVendorMaster_vb
     End Sub
     Private Sub RadBtnSave_Click(sender As System.Object, e As System.EventArgs) Handles RadBtnSave.Click
         ' Save proceeds only when ID and name are filled and a type is selected.
-        If IsAllFieldsEntered(New String() {"RadTxtID", "RadTxtVendorName"}) And Me.RadDrpType.SelectedIndex <> -1 Then
+        If IsAllFieldsEntered(New String() {Me.RadTxtID.Text, Me.RadTxtVendorName.Text}) And Me.RadDrpType.SelectedIndex <> -1 Then
             Call Save_Update_VendorMaster()
         End If
     End Sub

@@ -103,7 +103,7 @@ Public Class RadFrmWayBillEntry
             RadDrpUOMInvoice.SelectedIndex = -1
             '-----------------------------------
             Load_Combo(RadDrpUOMProduct, "select _UnitID,_UnitName from tbl_UnitMaster order by _UnitName", "_UnitName", "_UnitID")
-            RadDrpUOMInvoice.SelectedIndex = -1
+            RadDrpUOMProduct.SelectedIndex = -1
             '-----------------------------------
             Load_Combo(RadDrpCharges, "select Ch_ID,Ch_Name from Tbl_ChargesMaster order by Ch_Name", "Ch_Name", "Ch_ID")
             RadDrpCharges.SelectedIndex = -1
@@ -468,7 +468,7 @@ Public Class RadFrmWayBillEntry
                             "WBH_WayBillDate"},
                          {RadTxtID.Text,
                           Trim(RadTxtBLNumber.Text),
-                          Trim(RadDrpSupplier.SelectedValue).ToString,
+                          Trim(RadDrpSupInvNumber.SelectedValue).ToString,
                           RadDtpShippedDt.Value,
                           RadDtpWayBillDt.Value}, "Tbl_WayBill_Header") Then
 

@@ -64,7 +64,7 @@ Module TUBERModule
             End If
         Next ctlControl
     End Sub
-    Public Function IsAllFieldsEntered(_fields As String()) As Boolean
+    Public Function IsAllFieldsEntered(ParamArray _fields As String()) As Boolean
         For Each field As String In _fields
             If field = "" Then Return False
         Next
