@@ -128,9 +128,6 @@ Namespace Telerik.WinControls.UI
     Public Class RadPictureBox
         Inherits PictureBox
         Implements ISupportInitialize
-        Public Sub New()
-            SizeMode = PictureBoxSizeMode.Zoom
-        End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -182,6 +179,14 @@ Namespace Telerik.WinControls.UI
         End Sub
 
         ' NullText shows greyed in an empty box that does not have the focus.
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            MyBase.OnGotFocus(e)
+            Invalidate()
+        End Sub
+        Protected Overrides Sub OnLostFocus(e As EventArgs)
+            MyBase.OnLostFocus(e)
+            Invalidate()
+        End Sub
         Protected Overrides Sub WndProc(ByRef m As Message)
             MyBase.WndProc(m)
             If m.Msg = &HF AndAlso Not String.IsNullOrEmpty(NullText) AndAlso TextLength = 0 AndAlso Not Focused Then
@@ -247,9 +252,18 @@ Namespace Telerik.WinControls.UI
         End Sub
     End Class
 
+    ' Text set from code is read as a date in the current culture, whatever the display format.
     Public Class RadDateTimePicker
         Inherits DateTimePicker
         Implements ISupportInitialize
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                Me.Value = If(String.IsNullOrEmpty(value), Date.Now, CDate(value))
+            End Set
+        End Property
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
@@ -309,9 +323,34 @@ Namespace Telerik.WinControls.UI
             End Set
         End Property
 
+        ' An index past the items (SelectedIndex = 0 on an empty list) selects nothing. A bound ComboBox
+        ' under Mono can pass through the first row when -1 is set; the selection is set again and
+        ' SelectedIndexChanged is raised once, for the end state.
+        Private _quiet As Boolean
+        Public Overrides Property SelectedIndex As Integer
+            Get
+                Return MyBase.SelectedIndex
+            End Get
+            Set(value As Integer)
+                If value >= Items.Count Then value = -1
+                If value <> -1 OrElse MyBase.SelectedIndex = -1 Then
+                    MyBase.SelectedIndex = value
+                    Return
+                End If
+                _quiet = True
+                Try
+                    MyBase.SelectedIndex = -1
+                    If MyBase.SelectedIndex <> -1 Then MyBase.SelectedIndex = -1
+                Finally
+                    _quiet = False
+                End Try
+                RaiseEvent SelectedIndexChanged(Me, New Data.PositionChangedEventArgs)
+            End Set
+        End Property
+
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            RaiseEvent SelectedIndexChanged(Me, New Data.PositionChangedEventArgs)
+            If Not _quiet Then RaiseEvent SelectedIndexChanged(Me, New Data.PositionChangedEventArgs)
         End Sub
 
         Protected Overrides Sub OnLeave(e As EventArgs)

@@ -82,19 +82,6 @@ Namespace Telerik.WinControls.UI.Docking
         End Property
 
         Public Property ActiveWindow As ToolWindow
-            Get
-                Dim strip As ToolTabStrip = Nothing
-                For Each c As Control In Controls
-                    If TypeOf c Is ToolTabStrip Then strip = c
-                Next
-                If strip Is Nothing OrElse strip.SelectedIndex >= strip.Controls.Count Then Return Nothing
-                Return TryCast(strip.Controls(strip.SelectedIndex), ToolWindow)
-            End Get
-            Set(value As ToolWindow)
-                Dim strip As ToolTabStrip = TryCast(value.Parent, ToolTabStrip)
-                If strip IsNot Nothing Then strip.SelectedIndex = strip.Controls.IndexOf(value)
-            End Set
-        End Property
 
         Public Property AutoDetectMdiChildren As Boolean
             Get
@@ -127,6 +114,7 @@ Namespace Telerik.WinControls.UI.Docking
         ' The form becomes an MDI container; its MdiClient stays the form's child (Windows Forms wants
         ' that) and is kept over the document container, in front, at the same place and size.
         Private _client As MdiClient
+        Private _refitting, _refitPending As Boolean
         Private Sub AttachMdi()
             Dim f As Form = TryCast(Parent, Form)
             If Not _autoDetect OrElse f Is Nothing Then Return
@@ -135,10 +123,19 @@ Namespace Telerik.WinControls.UI.Docking
                 If TypeOf c Is MdiClient AndAlso c IsNot _client Then
                     _client = c
                     _client.Dock = DockStyle.None
-                    AddHandler Layout, Sub() PlaceClient()
-                    AddHandler LocationChanged, Sub() PlaceClient()
+                    AddHandler _client.ControlAdded, AddressOf ChildAdded
                 End If
             Next
+            PlaceClient()
+        End Sub
+
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            PlaceClient()
+        End Sub
+
+        Protected Overrides Sub OnLocationChanged(e As EventArgs)
+            MyBase.OnLocationChanged(e)
             PlaceClient()
         End Sub
 
@@ -147,6 +144,27 @@ Namespace Telerik.WinControls.UI.Docking
             If _client Is Nothing OrElse docs Is Nothing OrElse _client.Parent IsNot Parent Then Return
             _client.Bounds = New Rectangle(Left + docs.Left, Top + docs.Top, docs.Width, docs.Height)
             _client.BringToFront()
+        End Sub
+
+        ' Mono's MdiClient sizes its scroll bars while a child still has its designed size or is being
+        ' activated; once the children fill it, a resize makes it size them again (away).
+        Private Sub ChildAdded(sender As Object, e As ControlEventArgs)
+            AddHandler e.Control.SizeChanged, AddressOf Refit
+            AddHandler e.Control.VisibleChanged, AddressOf Refit
+            AddHandler CType(e.Control, Form).Activated, AddressOf Refit
+        End Sub
+
+        Private Sub Refit(sender As Object, e As EventArgs)
+            If _refitting OrElse _refitPending OrElse Not _client.IsHandleCreated Then Return
+            _refitPending = True
+            _client.BeginInvoke(New MethodInvoker(
+                Sub()
+                    _refitPending = False
+                    _refitting = True
+                    _client.Width += 1
+                    _client.Width -= 1
+                    _refitting = False
+                End Sub))
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

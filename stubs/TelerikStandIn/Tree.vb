@@ -12,6 +12,16 @@ Namespace Telerik.WinControls.UI
     Public Class RadTreeNode
         Inherits TreeNode
         Public Property Image As Image
+        ' The node keeps its image when selected.
+        Public Shadows Property ImageKey As String
+            Get
+                Return MyBase.ImageKey
+            End Get
+            Set(value As String)
+                MyBase.ImageKey = value
+                SelectedImageKey = value
+            End Set
+        End Property
         Public Property Expanded As Boolean
             Get
                 Return IsExpanded
