@@ -290,8 +290,8 @@ Namespace Telerik.WinControls.UI
         Public ReadOnly Property AutoCompleteSuggest As New AutoCompleteSuggestHelper
     End Class
 
-    ' An editable ComboBox (ReadOnly: pick only). SelectedIndexChanged carries Telerik's event
-    ' arguments; Text set to Nothing or "" clears the selection. With SuggestMode.Contains, text typed
+    ' An editable ComboBox (ReadOnly: pick only). SelectedIndexChanged has the signature the callers
+    ' handle; Text set to Nothing or "" clears the selection. With SuggestMode.Contains, text typed
     ' that names no item selects the first item containing it when the box is left.
     Public Class RadDropDownList
         Inherits ComboBox

@@ -162,7 +162,7 @@ Namespace Telerik.WinControls.UI.Docking
                     _refitPending = False
                     _refitting = True
                     _client.Width += 1
-                    _client.Width -= 1
+                    PlaceClient()
                     _refitting = False
                 End Sub))
         End Sub

@@ -65,6 +65,13 @@ Public MustInherit Class ProgramTest
         once.Start()
     End Sub
 
+    ''' <summary>Lets the program handle what is pending (layout, painting, posted calls), as between a user's steps.</summary>
+    Protected Shared Sub Settle()
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+        Next
+    End Sub
+
     ''' <summary>Types the text at the end of the box, a key at a time, the way a user's edit reaches it.</summary>
     Protected Shared Sub TypeInto(box As TextBoxBase, text As String)
         For Each key As Char In text
