@@ -242,8 +242,19 @@ Namespace Telerik.WinControls.UI
                 CheckState = CType(value, CheckState)
             End Set
         End Property
+        ' Mono calls one or both of these for a change, depending on how it was made.
+        Private _raised As CheckState
         Protected Overrides Sub OnCheckStateChanged(e As EventArgs)
             MyBase.OnCheckStateChanged(e)
+            RaiseToggleStateChanged()
+        End Sub
+        Protected Overrides Sub OnCheckedChanged(e As EventArgs)
+            MyBase.OnCheckedChanged(e)
+            RaiseToggleStateChanged()
+        End Sub
+        Private Sub RaiseToggleStateChanged()
+            If CheckState = _raised Then Return
+            _raised = CheckState
             RaiseEvent ToggleStateChanged(Me, New StateChangedEventArgs)
         End Sub
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

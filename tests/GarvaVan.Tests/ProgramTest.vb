@@ -102,6 +102,13 @@ Public MustInherit Class ProgramTest
         Return view.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(col.Index).FormattedValue)).ToArray()
     End Function
 
+    ''' <summary>Clicks the grid's row, then double-clicks it, as a user does.</summary>
+    Protected Shared Sub DoubleClickRow(grid As Control, row As Integer)
+        Dim view As DataGridView = Shown(grid)
+        view.CurrentCell = view.Rows(row).Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Rows of a query, read through the program's data-access class.</summary>
     Protected Shared Function Rows(sql As String) As DataRow()
         Return New SQLSERVER().GetDataSet(sql).Tables(0).Rows.Cast(Of DataRow)().ToArray()
