@@ -27,6 +27,7 @@ Public MustInherit Class ProgramTest
         Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
         Dim ui As New Threading.Thread(
             Sub()
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
                 Dim answer As New Timer With {.Interval = 50}
                 AddHandler answer.Tick, Sub() AnswerMessageBox()
                 answer.Start()
@@ -112,5 +113,10 @@ Public MustInherit Class ProgramTest
     ''' <summary>Rows of a query, read through the program's data-access class.</summary>
     Protected Shared Function Rows(sql As String) As DataRow()
         Return New SQLSERVER().GetDataSet(sql).Tables(0).Rows.Cast(Of DataRow)().ToArray()
+    End Function
+
+    ''' <summary>A row's values joined with "|", numbers without trailing zeros, NULLs left out.</summary>
+    Protected Shared Function Joined(row As DataRow) As String
+        Return String.Join("|", row.ItemArray.Where(Function(v) Not IsDBNull(v)).Select(Function(v) If(TypeOf v Is Decimal, CDec(v).ToString("0.###"), CStr(v))))
     End Function
 End Class

@@ -27,8 +27,7 @@ Public Class UnitMasterTests
                        units.RadBtnSave.PerformClick()
                        Assert.Empty(Messages)
                        Assert.Equal({"1|Kilogram|KG|Yes", "2|Bag|BAG|No|25|1"},
-                                    Rows("select _UnitID, _UnitName, _UnitShortCode, _IsBaseUnit, _BaseUnitQty, _BaseUnitID from tbl_UnitMaster order by _UnitID").
-                                        Select(Function(r) String.Join("|", r.ItemArray.Where(Function(v) Not IsDBNull(v)).Select(Function(v) Format(v)))))
+                                    Rows("select _UnitID, _UnitName, _UnitShortCode, _IsBaseUnit, _BaseUnitQty, _BaseUnitID from tbl_UnitMaster order by _UnitID").Select(AddressOf Joined))
                        Assert.Equal("Unit Master [Total: 2]", units.Text)
                        Assert.Equal({"Bag", "Kilogram"}, Column(units.RadGrdDetails, "Unit Name"))
                        Assert.Equal({"Kilogram [KG]", ""}, Column(units.RadGrdDetails, "Base Unit"))
@@ -48,7 +47,7 @@ Public Class UnitMasterTests
                        units.radTxtBU_Qty.Text = "50"
                        units.RadBtnSave.PerformClick()
                        Assert.Equal({"Updated Successfully"}, Messages)
-                       Assert.Equal({"Bag 25", "50"}, Rows("select _UnitName, _BaseUnitQty from tbl_UnitMaster where _UnitID = 2").Single().ItemArray.Select(Function(v) Format(v)))
+                       Assert.Equal("Bag 25|50", Joined(Rows("select _UnitName, _BaseUnitQty from tbl_UnitMaster where _UnitID = 2").Single()))
 
                        DoubleClickRow(units.RadGrdDetails, 0)
                        units.RadBtnDelete.PerformClick()
@@ -70,8 +69,4 @@ Public Class UnitMasterTests
                        Assert.Empty(Rows("select * from tbl_UnitMaster"))
                    End Sub)
     End Sub
-
-    Private Shared Function Format(value As Object) As String
-        Return If(TypeOf value Is Decimal, CDec(value).ToString("0.###"), CStr(value))
-    End Function
 End Class
