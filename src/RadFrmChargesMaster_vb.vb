@@ -128,4 +128,26 @@ Public Class RadFrmChargesMaster_vb
         End With
     End Sub
 
+    Private Sub Load_FromList(ByVal _ChargeID As String)
+        Dim _SQLSERVER As New SQLSERVER
+        Using _dr As SqlDataReader = _SQLSERVER.selectData("select * from Tbl_ChargesMaster where Ch_ID = @p0", _ChargeID)
+            If _dr.Read Then
+                Me.RadTxtID.Text = _dr.Item("Ch_ID").ToString()
+                Me.RadTxtChargeName.Text = _dr.Item("Ch_Name").ToString()
+                ' Fields stay locked after a lookup until Edit is pressed.
+                Activate_Fields(False)
+                Activate_Buttons_Lookup()
+                Me.RadBtnEdit.Focus()
+            End If
+        End Using
+    End Sub
+
+    Private Sub RadGrdDetails_DoubleClick(sender As Object, e As EventArgs) Handles RadGrdDetails.DoubleClick
+        With RadGrdDetails
+            If .Rows.Count > 0 AndAlso .SelectedRows.Count = 1 Then
+                Load_FromList(Trim(CStr(.SelectedRows(0).Cells("Ch_ID").Value)))
+            End If
+        End With
+    End Sub
+
 End Class

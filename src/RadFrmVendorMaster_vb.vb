@@ -125,4 +125,31 @@ Public Class RadFrmVendorMaster_vb
             .BestFitColumns()
         End With
     End Sub
+    Private Sub Load_FromList(ByVal _VendorID As String)
+        Dim SQL As SQLSERVER = New SQLSERVER
+        Using _dr As SqlDataReader = SQL.selectData("select * from Tbl_VendorMaster where Vendor_ID = @p0", _VendorID)
+            If _dr.Read Then
+                Me.RadTxtID.Text = _dr.Item("Vendor_ID").ToString()
+                Me.RadTxtVendorName.Text = _dr.Item("Vendor_Name").ToString()
+                Me.RadDrpType.SelectedValue = _dr.Item("Vendor_TypeID")
+                Me.RadTxtAddress.Text = _dr.Item("Vendor_Address").ToString()
+                Me.RadTxtMobile.Text = _dr.Item("Vendor_Mob").ToString()
+                Me.RadMskTxtEmail.Text = _dr.Item("Vendor_Email").ToString()
+                Me.RadTxtPhone.Text = _dr.Item("Vendor_Phone").ToString()
+                Me.RadTxtVAT.Text = _dr.Item("Vendor_VAT_Number").ToString()
+                Me.RadTxtContPerson.Text = _dr.Item("Vendor_ContactPerson").ToString()
+                ' Fields stay locked after a lookup until Edit is pressed.
+                Call Activate_Fields(False)
+                Call Activate_Buttons_Lookup()
+                Me.RadBtnEdit.Focus()
+            End If
+        End Using
+    End Sub
+    Private Sub RadGrdDetails_DoubleClick(sender As Object, e As EventArgs) Handles RadGrdDetails.DoubleClick
+        With Me.RadGrdDetails
+            If .Rows.Count > 0 AndAlso .SelectedRows.Count = 1 Then
+                Call Load_FromList(Trim(CStr(.SelectedRows(0).Cells("Code").Value)))
+            End If
+        End With
+    End Sub
 End Class

@@ -61,8 +61,12 @@ Public Class SQLSERVER
         Return Execute("DELETE FROM [" & table & "] WHERE " & where, New String() {})
     End Function
 
-    Public Function selectData(ByVal sql As String) As SqlDataReader
+    ''' <summary>
+    ''' A reader over the query's rows; any values go in as parameters @p0, @p1...
+    ''' </summary>
+    Public Function selectData(ByVal sql As String, ByVal ParamArray values() As String) As SqlDataReader
         Dim cmd As New SqlCommand(sql, Connect())
+        AddValues(cmd, values)
         Return cmd.ExecuteReader(CommandBehavior.CloseConnection)
     End Function
 
@@ -72,9 +76,7 @@ Public Class SQLSERVER
     Private Function Execute(ByVal sql As String, ByVal values() As String) As Boolean
         Try
             Using conn As SqlConnection = Connect(), cmd As New SqlCommand(sql, conn)
-                For i As Integer = 0 To values.Length - 1
-                    cmd.Parameters.AddWithValue("@p" & i, If(values(i) Is Nothing, CObj(DBNull.Value), values(i)))
-                Next
+                AddValues(cmd, values)
                 cmd.ExecuteNonQuery()
             End Using
             Return True
@@ -82,4 +84,10 @@ Public Class SQLSERVER
             Return False
         End Try
     End Function
+
+    Private Sub AddValues(ByVal cmd As SqlCommand, ByVal values() As String)
+        For i As Integer = 0 To values.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, If(values(i) Is Nothing, CObj(DBNull.Value), values(i)))
+        Next
+    End Sub
 End Class

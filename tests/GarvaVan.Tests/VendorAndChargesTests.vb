@@ -23,9 +23,10 @@ Public Class VendorAndChargesTests
                        Assert.Equal({"Supplier"}, Column(vendor.RadGrdDetails, "Vendor Type"))
                        Assert.False(vendor.RadGrpMain.Enabled)
 
-                       ' As a lookup of the vendor leaves the form (nothing in this part of the program looks one up).
-                       vendor.RadTxtID.Text = "VND1"
-                       vendor.Activate_Buttons_Lookup()
+                       DoubleClickRow(vendor.RadGrdDetails, 0)
+                       Assert.Equal({"VND1", "Acme Steel", "Supplier", "Port Road", "0501234567", "sales@acme.test", "Sam"},
+                                    {vendor.RadTxtID.Text, vendor.RadTxtVendorName.Text, vendor.RadDrpType.Text, vendor.RadTxtAddress.Text, vendor.RadTxtMobile.Text, vendor.RadMskTxtEmail.Text, vendor.RadTxtContPerson.Text})
+                       Assert.False(vendor.RadGrpMain.Enabled)
                        vendor.RadBtnEdit.PerformClick()
                        vendor.RadTxtVendorName.Text = "Acme Steel Trading"
                        Pick(vendor.RadDrpType, "Customer")
@@ -85,8 +86,8 @@ Public Class VendorAndChargesTests
                        Assert.Equal({"CHG1"}, Column(charges.RadGrdDetails, "Ch_ID"))
                        Assert.Equal({"Freight"}, Column(charges.RadGrdDetails, "Ch_Name"))
 
-                       charges.RadTxtID.Text = "CHG1"
-                       charges.Activate_Buttons_Lookup()
+                       DoubleClickRow(charges.RadGrdDetails, 0)
+                       Assert.Equal("Freight", charges.RadTxtChargeName.Text)
                        charges.RadBtnEdit.PerformClick()
                        charges.RadTxtChargeName.Text = "Sea Freight"
                        charges.RadBtnSave.PerformClick()
