@@ -1,9 +1,11 @@
 Imports Microsoft.Win32
 Public Class RadFrmLogin_vb
     Private Sub RadFrmLogin_vb_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim regKey As String = "HKEY_CURRENT_USER\Control Panel\International"
+        ' The short date format is set for this program's thread only, not for the user's system.
         Dim value As String = "dd/MMM/yyyy"
-        Microsoft.Win32.Registry.SetValue(regKey, "sShortDate", value)
+        Dim culture As System.Globalization.CultureInfo = CType(System.Globalization.CultureInfo.CurrentCulture.Clone(), System.Globalization.CultureInfo)
+        culture.DateTimeFormat.ShortDatePattern = value
+        System.Threading.Thread.CurrentThread.CurrentCulture = culture
 
 
         Load_Combo(radDrpLst_Username, "select User_ID,User_Name from tbl_UserMaster", "User_Name", "User_ID")

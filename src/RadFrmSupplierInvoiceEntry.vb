@@ -1,5 +1,7 @@
 Public Class RadFrmSupplierInvoiceEntry
     Dim Is_All_Save As Boolean = False
+    ' One bold font serves every summary cell, rather than a new font on each formatting event.
+    Private ReadOnly SummaryFont As New Font(SystemFonts.CaptionFont, FontStyle.Bold)
 #Region "Main Code"
     ''' <summary>
     ''' Entry mode: only Save and Undo are available while a document is being typed.
@@ -129,12 +131,12 @@ Public Class RadFrmSupplierInvoiceEntry
     End Sub
 
     Private Sub RadTxtQuantity_TextChanging(sender As Object, e As Telerik.WinControls.TextChangingEventArgs) Handles RadTxtQuantity.TextChanging
-        If Not IsNumeric(RadTxtQuantity.Text) Then
+        If Not IsNumeric(e.NewValue) And e.NewValue <> "" Then
             e.Cancel = True
         End If
     End Sub
     Private Sub RadTxtRate_TextChanging(sender As Object, e As Telerik.WinControls.TextChangingEventArgs) Handles RadTxtRate.TextChanging
-        If Not IsNumeric(RadTxtRate.Text) Then
+        If Not IsNumeric(e.NewValue) And e.NewValue <> "" Then
             e.Cancel = True
         End If
     End Sub
@@ -167,9 +169,10 @@ Public Class RadFrmSupplierInvoiceEntry
 
     End Function
     Private Sub RadBtnAddToGrid_Click(sender As Object, e As EventArgs) Handles RadBtnAddToGrid.Click
-        ' The new row reads the entry fields, so they are cleared only after AddToGrid.
+        ' The new row reads the entry fields, so they are cleared only after AddToGrid has added it.
+        Dim _Count As Integer = RadGrdDetails.Rows.Count
         AddToGrid()
-        clear_entry()
+        If RadGrdDetails.Rows.Count > _Count Then clear_entry()
     End Sub
     Private Sub clear_entry()
         'blank the ip fields for new entry
@@ -248,8 +251,7 @@ Public Class RadFrmSupplierInvoiceEntry
         '==========================================
         If TypeOf e.Row Is Telerik.WinControls.UI.GridViewSummaryRowInfo Then
             e.CellElement.TextAlignment = ContentAlignment.MiddleRight
-            Dim font As Font = New Font(SystemFonts.CaptionFont, FontStyle.Bold)
-            e.CellElement.Font = font
+            e.CellElement.Font = SummaryFont
         End If
     End Sub
     ''' <summary>
@@ -282,8 +284,9 @@ Public Class RadFrmSupplierInvoiceEntry
             ' Details are written only after the header insert returns True, so every detail row
             ' refers to a header key that was already stored.
             Save_Details()
-            ' Save_Details sets this flag when a detail insert returns True; the form resets and
-            ' the invoice list reloads only then.
+            ' Save_Details sets this flag only when every detail insert returns True; the form resets
+            ' and the invoice list reloads only then. Otherwise the header and its stored details are
+            ' removed, so the invoice can be saved again.
             If Is_All_Save = True Then
                 MsgBox("Supplier Invoice Saved Successfully", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "Save")
                 Activate_Buttons_FormLoad()
@@ -294,6 +297,10 @@ Public Class RadFrmSupplierInvoiceEntry
                 ' The adapter clears before filling, so the refill shows the new invoice without
                 ' duplicates.
                 Load_Grid()
+            Else
+                MsgBox("Supplier Invoice Saving FAILED", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Save")
+                SQL.deleteData("Tbl_Supplier_Invoice_Detail", "SID_ID = @p0", Trim(RadTxtID.Text))
+                SQL.deleteData("Tbl_Supplier_Invoice_Header", "SI_ID = @p0", Trim(RadTxtID.Text))
             End If
         End If
     End Sub
@@ -302,6 +309,7 @@ Public Class RadFrmSupplierInvoiceEntry
         '====================================================
         Dim SQL As New SQLSERVER
         Dim dtlRow As Telerik.WinControls.UI.GridViewRowInfo
+        Is_All_Save = False
         For Each dtlRow In RadGrdDetails.Rows
             If SQL.insertData(New String() {"SID_ID", "SID_ProductID", "SID_UOM_ID", "SID_PackageQty", "SID_Rate_Currency_ID", "SID_Rate", "SID_Tot_Amount", "SID_TotQty_TON"},
                        New String() {Trim(RadTxtID.Text),
@@ -316,6 +324,9 @@ Public Class RadFrmSupplierInvoiceEntry
                        "Tbl_Supplier_Invoice_Detail"
                        ) = True Then
                 Is_All_Save = True
+            Else
+                Is_All_Save = False
+                Exit For
             End If
         Next
 

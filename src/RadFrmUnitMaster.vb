@@ -210,6 +210,7 @@ Public Class RadFrmUnitMaster
                     End While
                 End If
             End With
+            _dr.Close()
         End If
     End Sub
 

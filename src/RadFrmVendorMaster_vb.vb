@@ -96,11 +96,11 @@ Public Class RadFrmVendorMaster_vb
             End If
         Else
             ' Vendor_ID is not among the updated columns; it is used only in the WHERE clause,
-            ' with single quotes doubled.
+            ' with single quotes doubled. CreatedBy keeps the user who created the vendor.
             If SQL.updateData(New String() {"Vendor_Name", "Vendor_TypeID", "Vendor_Address", "Vendor_Mob", _
-                                            "Vendor_Email", "Vendor_Phone", "Vendor_VAT_Number", "Vendor_ContactPerson", "CreatedBy"}, _
+                                            "Vendor_Email", "Vendor_Phone", "Vendor_VAT_Number", "Vendor_ContactPerson"}, _
                               New String() {Me.RadTxtVendorName.Text, _Type, Me.RadTxtAddress.Text, Me.RadTxtMobile.Text, _
-                                            Me.RadMskTxtEmail.Text, Me.RadTxtPhone.Text, Me.RadTxtVAT.Text, Me.RadTxtContPerson.Text, Current_UserName}, _
+                                            Me.RadMskTxtEmail.Text, Me.RadTxtPhone.Text, Me.RadTxtVAT.Text, Me.RadTxtContPerson.Text}, _
                               "Tbl_VendorMaster", "Vendor_ID='" & Replace(Trim(Me.RadTxtID.Text), "'", "''") & "'") Then
                 MsgBox("Vendor Master UPDATED Successfully", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
             Else

@@ -17,10 +17,14 @@ Public Class RadFrmWayBillEntry
     ''' </summary>
     Private IsSuplierInvoicesLoading As Boolean = False
     ''' <summary>
-    ''' Set True by Save_Products_Grid once a product row inserts. RadBtnSave_Click reads it to
-    ''' decide whether to report success and reset the form.
+    ''' Reset by each Save; True only once the header, every product row and every charge row have
+    ''' inserted. RadBtnSave_Click reads it to decide whether to report success and reset the form.
     ''' </summary>
     Private Is_All_Save As Boolean = False
+    ''' <summary>
+    ''' The bold font of both grids' summary cells, made once rather than on each formatting event.
+    ''' </summary>
+    Private ReadOnly SummaryFont As New Font(System.Drawing.SystemFonts.CaptionFont, FontStyle.Bold)
 
     Private Sub Activate_Buttons_New()
         RadBtnNew.Enabled = False
@@ -208,7 +212,7 @@ Public Class RadFrmWayBillEntry
     End Function
 
     Private Sub RadTxtQtyProduct_TextChanging(sender As Object, e As TextChangingEventArgs) Handles RadTxtQtyProduct.TextChanging
-        If Not IsNumeric(RadTxtQtyProduct.Text) Then
+        If Not IsNumeric(e.NewValue) And e.NewValue <> "" Then
             e.Cancel = True
         End If
     End Sub
@@ -220,16 +224,18 @@ Public Class RadFrmWayBillEntry
     End Sub
 
     Private Sub RadTxtMeasurement_TextChanging(sender As Object, e As TextChangingEventArgs) Handles RadTxtMeasurement.TextChanging
-        If Not IsNumeric(RadTxtMeasurement.Text) Then
+        If Not IsNumeric(e.NewValue) And e.NewValue <> "" Then
             e.Cancel = True
         End If
     End Sub
 
     Private Sub RadBtnAddItem_Click(sender As Object, e As EventArgs) Handles RadBtnAddItem.Click
+        Dim _Count As Integer = RadGrdDetails.Rows.Count
         Add_To_Grid_Products()
-        ' Only the container number is cleared. Product, UOM, quantity and measurement stay
-        ' filled, so the same product can be added quickly for another container.
-        ClearProductEntries()
+        ' Only the container number is cleared, and only when the row was added. Product, UOM,
+        ' quantity and measurement stay filled, so the same product can be added quickly for another
+        ' container.
+        If RadGrdDetails.Rows.Count > _Count Then ClearProductEntries()
         RadTxtContainerNo.Focus()
     End Sub
 
@@ -353,24 +359,21 @@ Public Class RadFrmWayBillEntry
 
             e.CellElement.TextAlignment = ContentAlignment.MiddleRight
 
-            ' Adjust the cell font.
-            Dim boldFont As Font = New Font(System.Drawing.SystemFonts.CaptionFont, FontStyle.Bold)
-
-            ' Assign the adjusted font to the element.
-            e.CellElement.Font = boldFont
+            ' Assign the bold font to the element.
+            e.CellElement.Font = SummaryFont
 
         End If
 
     End Sub
 
     Private Sub RadTxtRate_TextChanging(sender As Object, e As TextChangingEventArgs) Handles RadTxtRate.TextChanging
-        If Not IsNumeric(RadTxtRate.Text) Then
+        If Not IsNumeric(e.NewValue) And e.NewValue <> "" Then
             e.Cancel = True
         End If
     End Sub
 
     Private Sub RadTxtQtyInv_TextChanging(sender As Object, e As TextChangingEventArgs) Handles RadTxtQtyInv.TextChanging
-        If Not IsNumeric(RadTxtQtyInv.Text) Then
+        If Not IsNumeric(e.NewValue) And e.NewValue <> "" Then
             e.Cancel = True
         End If
     End Sub
@@ -382,8 +385,10 @@ Public Class RadFrmWayBillEntry
     End Sub
 
     Private Sub RadBtnAddInvoice_Click(sender As Object, e As EventArgs) Handles RadBtnAddInvoice.Click
+        Dim _Count As Integer = RadGrdInvoice.Rows.Count
         Add_To_Grid_Invoice()
-        ClearInvoiceEntries()
+        ' The entries are cleared only when the charge row was added.
+        If RadGrdInvoice.Rows.Count > _Count Then ClearInvoiceEntries()
         RadDrpCharges.Focus()
     End Sub
 
@@ -402,11 +407,8 @@ Public Class RadFrmWayBillEntry
 
             e.CellElement.TextAlignment = ContentAlignment.MiddleRight
 
-            ' Adjust the cell font.
-            Dim boldFont As Font = New Font(System.Drawing.SystemFonts.CaptionFont, FontStyle.Bold)
-
-            ' Assign the adjusted font to the element.
-            e.CellElement.Font = boldFont
+            ' Assign the bold font to the element.
+            e.CellElement.Font = SummaryFont
 
         End If
     End Sub
@@ -441,7 +443,9 @@ Public Class RadFrmWayBillEntry
             Exit Sub
         End If
 
-        Save_Header()
+        ' Only a new way bill (EditOn False) is inserted here.
+        Is_All_Save = False
+        If EditOn = False Then Save_Header()
 
         If Is_All_Save = True Then
             MsgBox("Data saved successfully", vbInformation, "Tuber")
@@ -486,7 +490,7 @@ Public Class RadFrmWayBillEntry
         Dim IsSave As Boolean = False
 
         ' Each product row is tied to the header through WBH_P_ID. A failure stops the loop and
-        ' removes the header.
+        ' removes the header and the product rows already stored.
         For Each _row As GridViewRowInfo In RadGrdDetails.Rows
             If db.insertData({"WBH_P_ID",
                               "WBP_ProductID",
@@ -506,7 +510,9 @@ Public Class RadFrmWayBillEntry
                 Is_All_Save = True
             Else
                 MsgBox("Error in saving the Product data", vbExclamation, "Tuber")
+                Is_All_Save = False
                 Delete_Header()
+                Delete_Products()
                 Exit Sub
             End If
         Next
@@ -540,6 +546,7 @@ Public Class RadFrmWayBillEntry
                 Is_All_Save = True
             Else
                 MsgBox("Error in saving the Charges data", vbExclamation, "Tuber")
+                Is_All_Save = False
                 Delete_Header()
                 Delete_Products()
                 Exit Sub

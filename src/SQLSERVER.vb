@@ -57,8 +57,11 @@ Public Class SQLSERVER
         Return Execute("UPDATE [" & table & "] SET " & String.Join(", ", sets) & " WHERE " & where, values)
     End Function
 
-    Public Function deleteData(ByVal table As String, ByVal where As String) As Boolean
-        Return Execute("DELETE FROM [" & table & "] WHERE " & where, New String() {})
+    ''' <summary>
+    ''' Deletes the rows that match the where-clause; any values go in as parameters @p0, @p1...
+    ''' </summary>
+    Public Function deleteData(ByVal table As String, ByVal where As String, ByVal ParamArray values() As String) As Boolean
+        Return Execute("DELETE FROM [" & table & "] WHERE " & where, values)
     End Function
 
     ''' <summary>

@@ -51,6 +51,8 @@ Friend Class SqliteSession
                 Dim r As New StmtResult
                 results.Add(r)
                 Try
+                    ' T-SQL has no positional ? placeholders (SQLite would bind them).
+                    If Regex.IsMatch(Regex.Replace(stmt, "'(?:[^']|'')*'", ""), "\?") Then Throw New InvalidOperationException("Incorrect syntax near '?'.")
                     Using cmd As New SqliteCommand(stmt, _db)
                         For Each p In If(params, New List(Of KeyValuePair(Of String, Object)))
                             Dim v = p.Value
@@ -128,7 +130,7 @@ Friend Class SqliteSession
         End Select
     End Function
 
-    ''' <summary>The value SQL Server would store in a column of the declared type, or Nothing if it does not convert.</summary>
+    ''' <summary>The value SQL Server would store in a column of the declared type, or Nothing if it does not convert or overflows the column's precision.</summary>
     Friend Shared Function Store(decl As String, v As Object) As Object
         If v Is Nothing OrElse IsDBNull(v) Then Return DBNull.Value
         Dim kind = DeclKind(decl), s = TryCast(v, String), d As Double
@@ -149,6 +151,8 @@ Friend Class SqliteSession
         ElseIf s.Trim() <> "" AndAlso Not Double.TryParse(s, NumberStyles.Float, Inv, d) Then
             Return Nothing
         End If
+        Dim m = Regex.Match(decl, "\((\d+)\s*(?:,\s*(\d+))?\)")
+        If kind = "M"c AndAlso m.Success AndAlso Math.Abs(d) >= 10 ^ (CInt(m.Groups(1).Value) - CInt(Val(m.Groups(2).Value))) Then Return Nothing ' overflow
         Select Case kind
             Case "I"c, "L"c : Return CLng(Math.Truncate(d))
             Case "B"c : Return If(d <> 0, 1L, 0L)

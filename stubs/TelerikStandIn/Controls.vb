@@ -5,6 +5,10 @@
 Namespace Telerik.WinControls
     Public Class TextChangingEventArgs
         Inherits CancelEventArgs
+        Public ReadOnly Property NewValue As String
+        Public Sub New(newValue As String)
+            Me.NewValue = newValue
+        End Sub
     End Class
 End Namespace
 
@@ -134,20 +138,20 @@ Namespace Telerik.WinControls.UI
         End Sub
     End Class
 
-    ' A user's edit (typing, paste) raises TextChanging while Text already holds the proposed text;
-    ' Cancel puts the previous text back and no TextChanged follows. Text set from code always takes
-    ' effect and raises only TextChanged.
+    ' A user's edit (typing, paste) raises TextChanging with the proposed text in NewValue while Text
+    ' still reads the previous text; Cancel puts the previous text back and no TextChanged follows. Text
+    ' set from code always takes effect and raises only TextChanged.
     Public Class RadTextBox
         Inherits TextBox
         Implements ISupportInitialize
-        Private _accepted As String = "", _fromCode As Integer, _restoring As Boolean
+        Private _accepted As String = "", _fromCode As Integer, _restoring As Boolean, _changing As Boolean
         Public Event TextChanging(sender As Object, e As TextChangingEventArgs)
         Public ReadOnly Property RootElement As New RadRootElement
         Public Property NullText As String
 
         Public Overrides Property Text As String
             Get
-                Return MyBase.Text
+                Return If(_changing, _accepted, MyBase.Text)
             End Get
             Set(value As String)
                 _fromCode += 1
@@ -163,8 +167,10 @@ Namespace Telerik.WinControls.UI
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             If _restoring Then Return
             If _fromCode = 0 AndAlso MyBase.Text <> _accepted Then
-                Dim args As New TextChangingEventArgs
+                Dim args As New TextChangingEventArgs(MyBase.Text)
+                _changing = True
                 RaiseEvent TextChanging(Me, args)
+                _changing = False
                 If args.Cancel Then
                     Dim caret As Integer = Math.Max(0, SelectionStart - (MyBase.Text.Length - _accepted.Length))
                     _restoring = True

@@ -60,10 +60,36 @@ Public Class InvoiceTests
                        TypeInto(invoice.RadTxtQuantity, "40")
                        TypeInto(invoice.RadTxtRate, "300")
                        invoice.RadBtnAddToGrid.PerformClick()
+                       Assert.Equal({"40", "300"}, {invoice.RadTxtQuantity.Text, invoice.RadTxtRate.Text})
                        invoice.RadBtnSave.PerformClick()
                        Assert.Equal({"Please fill in all the required fields", "Please fill in all the required fields"}, Messages)
                        Assert.Equal(0, invoice.RadGrdDetails.Rows.Count)
                        Assert.Empty(Rows("select * from Tbl_Supplier_Invoice_Header"))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Supplier_invoice_whose_lines_fail_to_save_is_reported_and_removed()
+        EnterMasters()
+        OnUiThread(Sub()
+                       Dim invoice = Forms.RadFrmSupplierInvoiceEntry
+                       invoice.Show()
+                       invoice.RadBtnNew.PerformClick()
+                       invoice.RadTxtInvoiceNumber.Text = "INV-100"
+                       Pick(invoice.RadDrpSupplier, "Acme Steel")
+                       For Each quantity In {"40", "9999999999999999"}
+                           Pick(invoice.RadDrpProduct, "Cement")
+                           Pick(invoice.RadDrpUOM, "Bag")
+                           Pick(invoice.RadDrpCurrency, "USD")
+                           TypeInto(invoice.RadTxtQuantity, quantity)
+                           TypeInto(invoice.RadTxtRate, "300")
+                           invoice.RadBtnAddToGrid.PerformClick()
+                       Next
+                       invoice.RadBtnSave.PerformClick()
+                       Assert.Equal({"Supplier Invoice Saving FAILED"}, Messages)
+                       Assert.Empty(Rows("select * from Tbl_Supplier_Invoice_Header"))
+                       Assert.Empty(Rows("select * from Tbl_Supplier_Invoice_Detail"))
+                       Assert.Equal(2, invoice.RadGrdDetails.Rows.Count)
                    End Sub)
     End Sub
 
@@ -117,6 +143,56 @@ Public Class InvoiceTests
                        Assert.Equal("WBL1|2|2|5|125|CONT-1|3.7", Joined(Rows("select WBH_P_ID, WBP_ProductID, WBP_Unit_ID, WBP_Qty, WBP_TotWeight, WBP_ContainerNO, WBP_Measurement from Tbl_WayBill_ProductsDet").Single()))
                        Assert.Equal("WBL1|CHG1|12.5|2|1|4|50", Joined(Rows("select WBH_ID_I, WBI_ChargeID, WBI_Rate, WBI_UnitID, WBI_CurrencyID, WBI_Qty, WBI_Amount from Tbl_WayBill_InvoiceDet").Single()))
                        Assert.Equal(0, wayBill.RadGrdDetails.Rows.Count)
+
+                       wayBill.RadBtnNew.PerformClick()
+                       wayBill.RadTxtBLNumber.Text = "BL-2"
+                       Pick(wayBill.RadDrpSupplier, "Acme Steel")
+                       Pick(wayBill.RadDrpSupInvNumber, "INV-100")
+                       Pick(wayBill.RadDrpUOMProduct, "Bag")
+                       TypeInto(wayBill.RadTxtQtyProduct, "1")
+                       wayBill.RadBtnAddItem.PerformClick()
+                       Assert.True(db.insertData({"WBH_ID"}, {"WBL2"}, "Tbl_WayBill_Header"))
+                       wayBill.RadBtnSave.PerformClick()
+                       Assert.Equal({"Data saved successfully", "Error in saving the data"}, Messages)
+                       Assert.Equal(1, wayBill.RadGrdDetails.Rows.Count)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Way_bill_whose_rows_fail_to_save_is_reported_and_removed()
+        EnterMasters()
+        Dim db As New SQLSERVER
+        db.insertData({"SI_ID", "SI_InvoiceNo", "SI_Date", "SI_SupID"}, {"SIN1", "INV-100", "11/01/2026", "VND1"}, "Tbl_Supplier_Invoice_Header")
+        db.insertData({"SID_ID", "SID_ProductID"}, {"SIN1", "1"}, "Tbl_Supplier_Invoice_Detail")
+        OnUiThread(Sub()
+                       Dim wayBill = Forms.RadFrmWayBillEntry
+                       wayBill.Show()
+                       wayBill.RadBtnNew.PerformClick()
+                       wayBill.RadTxtBLNumber.Text = "BL-1"
+                       Pick(wayBill.RadDrpSupplier, "Acme Steel")
+                       Pick(wayBill.RadDrpSupInvNumber, "INV-100")
+                       Pick(wayBill.RadDrpUOMProduct, "Bag")
+                       TypeInto(wayBill.RadTxtQtyProduct, "5")
+                       wayBill.RadBtnAddItem.PerformClick()
+                       Pick(wayBill.RadDrpCharges, "Freight")
+                       TypeInto(wayBill.RadTxtRate, "9999999999999999")
+                       Pick(wayBill.RadDrpUOMInvoice, "Bag")
+                       TypeInto(wayBill.RadTxtQtyInv, "4")
+                       wayBill.RadBtnAddInvoice.PerformClick()
+                       Assert.Equal({"Freight", "4"}, {wayBill.RadDrpCharges.Text, wayBill.RadTxtQtyInv.Text})
+                       Pick(wayBill.RadDrpCurrency, "USD")
+                       wayBill.RadBtnAddInvoice.PerformClick()
+                       wayBill.RadBtnSave.PerformClick()
+                       Assert.Equal({"Error in saving the Charges data"}, Messages)
+
+                       TypeInto(wayBill.RadTxtQtyProduct, "999999999999999")
+                       wayBill.RadBtnAddItem.PerformClick()
+                       wayBill.RadBtnSave.PerformClick()
+                       Assert.Equal({"Error in saving the Charges data", "Error in saving the Product data"}, Messages)
+                       Assert.Empty(Rows("select * from Tbl_WayBill_Header"))
+                       Assert.Empty(Rows("select * from Tbl_WayBill_ProductsDet"))
+                       Assert.Empty(Rows("select * from Tbl_WayBill_InvoiceDet"))
+                       Assert.Equal(2, wayBill.RadGrdDetails.Rows.Count)
                    End Sub)
     End Sub
 

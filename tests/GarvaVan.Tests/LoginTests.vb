@@ -5,8 +5,11 @@ Public Class LoginTests
     Public Sub Start_opens_the_login_form_listing_the_users()
         OnUiThread(Sub()
                        Dim login = Forms.RadFrmLogin_vb
+                       Dim systemFormat As Object = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", Nothing)
                        login.Show()
                        Assert.True(login.Visible)
+                       Assert.Equal("16/Dec/2026", New Date(2026, 12, 16).ToShortDateString())
+                       Assert.Equal(systemFormat, Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\International", "sShortDate", Nothing))
                        Dim users As String() = Rows("select User_Name from tbl_UserMaster").Select(Function(r) CStr(r(0))).ToArray()
                        Assert.Equal(users.OrderBy(Function(u) u), Items(login.radDrpLst_Username).OrderBy(Function(u) u))
                    End Sub)

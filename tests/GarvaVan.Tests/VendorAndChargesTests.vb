@@ -14,6 +14,7 @@ Public Class VendorAndChargesTests
                        vendor.RadTxtMobile.Text = "0501234567"
                        vendor.RadMskTxtEmail.Text = "sales@acme.test"
                        vendor.RadTxtContPerson.Text = "Sam"
+                       Current_UserName = "admin"
                        vendor.RadBtnSave.PerformClick()
                        Assert.Equal({"Vendor Master SAVED Successfully"}, Messages)
                        Dim saved As DataRow = Rows("select * from Tbl_VendorMaster").Single()
@@ -30,9 +31,10 @@ Public Class VendorAndChargesTests
                        vendor.RadBtnEdit.PerformClick()
                        vendor.RadTxtVendorName.Text = "Acme Steel Trading"
                        Pick(vendor.RadDrpType, "Customer")
+                       Current_UserName = "clerk"
                        vendor.RadBtnSave.PerformClick()
                        Assert.Equal("Vendor Master UPDATED Successfully", Messages.Last())
-                       Assert.Equal({"VND1", "Acme Steel Trading", "2"}, Rows("select Vendor_ID, Vendor_Name, Vendor_TypeID from Tbl_VendorMaster").Single().ItemArray.Select(Function(v) CStr(v)))
+                       Assert.Equal({"VND1", "Acme Steel Trading", "2", "admin"}, Rows("select Vendor_ID, Vendor_Name, Vendor_TypeID, CreatedBy from Tbl_VendorMaster").Single().ItemArray.Select(Function(v) CStr(v)))
                        Assert.Equal({"Customer"}, Column(vendor.RadGrdDetails, "Vendor Type"))
 
                        vendor.RadBtnNew.PerformClick()
@@ -94,6 +96,12 @@ Public Class VendorAndChargesTests
                        Assert.Equal("Charges Master UPDATED Successfully", Messages.Last())
                        Assert.Equal({"CHG1", "Sea Freight"}, Rows("select Ch_ID, Ch_Name from Tbl_ChargesMaster").Single().ItemArray.Select(Function(v) CStr(v)))
                        Assert.Equal({"Sea Freight"}, Column(charges.RadGrdDetails, "Ch_Name"))
+
+                       Dim adapter = charges.TA_Tbl_ChargesMasterTableAdapter
+                       Assert.Equal(1, adapter.Insert("CHG2", "Handling"))
+                       Assert.Equal(1, adapter.Update("CHG3", "Port Handling", "CHG2"))
+                       Assert.Equal(1, adapter.Delete("CHG1"))
+                       Assert.Equal("CHG3|Port Handling", Joined(Rows("select Ch_ID, Ch_Name from Tbl_ChargesMaster").Single()))
                    End Sub)
     End Sub
 
