@@ -81,11 +81,11 @@ Public Class RadFrmChargesMaster_vb
 
     Private Sub RadBtnSave_Click(sender As Object, e As EventArgs) Handles RadBtnSave.Click
         If IsAllFieldsEntered(New String() {Me.RadTxtID.Text, Me.RadTxtChargeName.Text}) Then
-            Save_Update_VendorMaster()
+            Save_Update_ChargesMaster()
         End If
     End Sub
 
-    Private Sub Save_Update_VendorMaster()
+    Private Sub Save_Update_ChargesMaster()
         Dim _SQLSERVER As New SQLSERVER
         If EditOn = False Then
             If _SQLSERVER.insertData(New String() {"Ch_ID", "Ch_Name"}, New String() {Trim(Me.RadTxtID.Text), Me.RadTxtChargeName.Text}, "Tbl_ChargesMaster") = True Then
