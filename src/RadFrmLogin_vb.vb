@@ -2,9 +2,8 @@ Imports Microsoft.Win32
 Public Class RadFrmLogin_vb
     Private Sub RadFrmLogin_vb_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The short date format is set for this program's thread only, not for the user's system.
-        Dim value As String = "dd/MMM/yyyy"
-        Dim culture As System.Globalization.CultureInfo = CType(System.Globalization.CultureInfo.CurrentCulture.Clone(), System.Globalization.CultureInfo)
-        culture.DateTimeFormat.ShortDatePattern = value
+        Dim culture As System.Globalization.CultureInfo = System.Globalization.CultureInfo.CurrentCulture.Clone()
+        culture.DateTimeFormat.ShortDatePattern = "dd/MMM/yyyy"
         System.Threading.Thread.CurrentThread.CurrentCulture = culture
 
 

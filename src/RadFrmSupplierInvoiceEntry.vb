@@ -35,13 +35,11 @@ Public Class RadFrmSupplierInvoiceEntry
         RadBtnUndo.Enabled = False
     End Sub
     Private Sub Auto_Gen_ID()
-        Dim Max_ID As Long
         '=====================================
         Dim SQL As New SQLSERVER
         ' The header key is "SIN" followed by the number getMaxID returns; Save_Header and every
         ' detail row store this same text.
-        Max_ID = SQL.getMaxID("Tbl_Supplier_Invoice_Header", "SI_ID")
-        RadTxtID.Text = Trim("SIN" & Max_ID)
+        RadTxtID.Text = Trim("SIN" & SQL.getMaxID("Tbl_Supplier_Invoice_Header", "SI_ID"))
     End Sub
     ''' <summary>
     ''' One switch enables or disables the header, the entry fields and the detail grid together.
@@ -162,10 +160,8 @@ Public Class RadFrmSupplierInvoiceEntry
         'Base unit is base quantity
         '================================================================
         Dim SQL As New SQLSERVER
-        Dim Base_Unit As Integer
         ' Reads the base quantity only for a unit row with _BaseUnitID = 1.
-        Base_Unit = SQL._lookup("_BaseUnitQty", "tbl_UnitMaster", "_UnitID = " & _UOM_ID & " and _BaseUnitID= 1")
-        Return Base_Unit
+        Return SQL._lookup("_BaseUnitQty", "tbl_UnitMaster", "_UnitID = " & _UOM_ID & " and _BaseUnitID= 1")
 
     End Function
     Private Sub RadBtnAddToGrid_Click(sender As Object, e As EventArgs) Handles RadBtnAddToGrid.Click

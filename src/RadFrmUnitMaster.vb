@@ -77,7 +77,7 @@ Public Class RadFrmUnitMaster
         If radTxtUnitID.Text <> "" Then
             If MsgBox("Are you sure that you want to permanently delete " & radTxtUnitName.Text & " ?", vbYesNo) = vbYes Then
                 Dim _SQLSERVER As New SQLSERVER
-                If _SQLSERVER.deleteData("tbl_UnitMaster", "_UnitID = " & Val(Trim(radTxtUnitID.Text)) & "") = True Then
+                If _SQLSERVER.deleteData("tbl_UnitMaster", "_UnitID = " & Val(Trim(radTxtUnitID.Text))) = True Then
                     MsgBox("Deleted Successfully", vbInformation)
                     Load_ListALL()
                     Activate_Buttons_FormLoad()
@@ -129,7 +129,7 @@ Public Class RadFrmUnitMaster
                     If _IsBaseUnit = "Yes" Then
                         ' The update is keyed on the disabled ID box, which only Load_FromList
                         ' fills.
-                        If _SQLSERVER.updateData({"_UnitName", "_UnitShortCode", "_IsBaseUnit"}, {radTxtUnitName.Text, radTxtShortName.Text, _IsBaseUnit}, "tbl_UnitMaster", "_UnitID=" & Val(radTxtUnitID.Text) & "") Then
+                        If _SQLSERVER.updateData({"_UnitName", "_UnitShortCode", "_IsBaseUnit"}, {radTxtUnitName.Text, radTxtShortName.Text, _IsBaseUnit}, "tbl_UnitMaster", "_UnitID=" & Val(radTxtUnitID.Text)) Then
                             MsgBox("Updated Successfully", vbInformation)
                         Else
                             MsgBox("Update FAILD", vbInformation)
@@ -137,7 +137,7 @@ Public Class RadFrmUnitMaster
                         End If
                     ElseIf _IsBaseUnit = "No" Then
                         If Not radDrpBaseUnit.SelectedIndex = -1 Then _BaseUnitId = Trim(radDrpBaseUnit.SelectedValue.ToString)
-                        If _SQLSERVER.updateData({"_UnitName", "_UnitShortCode", "_IsBaseUnit", "_BaseUnitQty", "_BaseUnitID"}, {radTxtUnitName.Text, radTxtShortName.Text, _IsBaseUnit, radTxtBU_Qty.Text, _BaseUnitId}, "tbl_UnitMaster", "_UnitID=" & Val(radTxtUnitID.Text) & "") Then
+                        If _SQLSERVER.updateData({"_UnitName", "_UnitShortCode", "_IsBaseUnit", "_BaseUnitQty", "_BaseUnitID"}, {radTxtUnitName.Text, radTxtShortName.Text, _IsBaseUnit, radTxtBU_Qty.Text, _BaseUnitId}, "tbl_UnitMaster", "_UnitID=" & Val(radTxtUnitID.Text)) Then
                             MsgBox("Updated Successfully", vbInformation)
                         Else
                             MsgBox("Update FAILD", vbInformation)

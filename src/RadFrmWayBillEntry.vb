@@ -204,11 +204,9 @@ Public Class RadFrmWayBillEntry
 
     Private Function Get_BaseUnit(_UOM_ID As Integer) As Integer
         Dim db As New SQLSERVER
-        Dim _Qty As Integer
 
-        ' Only units whose _BaseUnitID is 1 are looked up. The result is held as an Integer.
-        _Qty = db._lookup("_BaseUnitQty", "tbl_UnitMaster", "_UnitID = " & _UOM_ID & " and _BaseUnitID= 1")
-        Return _Qty
+        ' Only units whose _BaseUnitID is 1 are looked up. The result is returned as an Integer.
+        Return db._lookup("_BaseUnitQty", "tbl_UnitMaster", "_UnitID = " & _UOM_ID & " and _BaseUnitID= 1")
     End Function
 
     Private Sub RadTxtQtyProduct_TextChanging(sender As Object, e As TextChangingEventArgs) Handles RadTxtQtyProduct.TextChanging
@@ -244,8 +242,7 @@ Public Class RadFrmWayBillEntry
         ' When a check fails, nothing is added and nothing is reported.
         If Not RadDrpProduct.SelectedIndex = -1 And Not RadDrpUOMProduct.SelectedIndex = -1 And Not RadTxtQtyProduct.Text = "" And Not RadTxtTotWeight.Text = "" Then
             'ItemID + Item + UOM_ID + UOM + Qty + TotWeight + Container + Measurement
-            Dim newRow(70) As String
-            newRow = {
+            Dim newRow() As String = {
                     Trim(RadDrpProduct.SelectedValue.ToString()), ' ItemID
                     RadDrpProduct.Text, ' ItemName
                     Trim(RadDrpUOMProduct.SelectedValue.ToString()), 'UOMID
@@ -302,8 +299,7 @@ Public Class RadFrmWayBillEntry
         If Not RadDrpCharges.SelectedIndex = -1 And Val(RadTxtRate.Text) > 0 And Not RadDrpUOMInvoice.SelectedIndex = -1 And Not RadDrpCurrency.SelectedIndex = -1 And Val(RadTxtQtyInv.Text) > 0 Then
 
             'Charge ID + Charge + Rate + UOMID + UOM + CurrencyID + Currency + Qty + Total
-            Dim newRow(90) As String
-            newRow = {
+            Dim newRow() As String = {
                     Trim(RadDrpCharges.SelectedValue.ToString()), ' ChargeID
                     RadDrpCharges.Text, ' Charge
                     RadTxtRate.Text, ' Rate
@@ -487,7 +483,6 @@ Public Class RadFrmWayBillEntry
         Dim db As New SQLSERVER
 
         'colItemID colItemName colUOMID colUOM colQty colTotWeight colContNumber colMeasurement
-        Dim IsSave As Boolean = False
 
         ' Each product row is tied to the header through WBH_P_ID. A failure stops the loop and
         ' removes the header and the product rows already stored.
