@@ -1,4 +1,3 @@
-Imports Microsoft.Win32
 Public Class RadFrmLogin_vb
     Private Sub RadFrmLogin_vb_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The short date format is set for this program's thread only, not for the user's system.

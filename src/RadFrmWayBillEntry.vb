@@ -1,7 +1,4 @@
-Imports System.Data.SqlClient
-Imports System.Runtime.InteropServices
 Imports Telerik.WinControls.UI
-Imports Telerik.WinControls.Data
 Imports Telerik.WinControls
 
 Public Class RadFrmWayBillEntry

@@ -2,9 +2,9 @@ Imports Telerik.WinControls.UI
 Module TUBERModule
     Public ConnStr, Current_UserID, Current_CompanyID, Current_companyName, Current_UserName As String
     Public EditOn As Boolean
-    Public Sub Load_ChildForms(FormName As Form, Optional _ControlName As String = "", Optional _ControlValue As String = "", Optional _MDIFormName As String = "")
+    Public Sub Load_ChildForms(ChildForm As Form, Optional _ControlName As String = "", Optional _ControlValue As String = "", Optional _MDIFormName As String = "")
 
-        With FormName
+        With ChildForm
             If _MDIFormName = "" Then
                 .MdiParent = RadFrmHome_vb
             End If
@@ -19,12 +19,12 @@ Module TUBERModule
         End With
 
     End Sub
-    Public Sub Load_Combo(cmbname As Object, Query As String, displaymember As String, valuemember As String)
+    Public Sub Load_Combo(combo As Object, Query As String, displaymember As String, valuemember As String)
 
         Dim _connection As SQLSERVER = New SQLSERVER
 
         Dim _Ds As DataSet = _connection.GetDataSet(Query)
-        With cmbname
+        With combo
             .DataSource = _Ds.Tables(0)
             .DisplayMember = displaymember
             .ValueMember = valuemember
