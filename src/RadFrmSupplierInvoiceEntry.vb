@@ -261,7 +261,6 @@ Public Class RadFrmSupplierInvoiceEntry
             ' Only a new invoice (EditOn False) is inserted here.
             If EditOn = False Then
                 Save_Header(RadDrpSupplier.SelectedValue.ToString)
-            Else
             End If
         Else
             MsgBox("Please fill in all the required fields", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Save")

@@ -180,7 +180,7 @@ Public Class RadFrmUnitMaster
 
     Private Sub Load_FromList(ByVal _UnitID As String)
         Dim _SQLSERVER As New SQLSERVER
-        Dim _IntUnitID As Integer = 0
+        Dim _BaseUnitID As Integer = 0
         ' Val reduces the ID text to a number before it goes into the query, so text that is not
         ' numeric looks up _UnitID 0.
         Dim _dr As System.Data.SqlClient.SqlDataReader = _SQLSERVER.selectData("Select * from tbl_UnitMaster where _UnitID = '" & Val(Trim(_UnitID)) & "' ")
@@ -199,8 +199,8 @@ Public Class RadFrmUnitMaster
                             radTxtBU_Qty.Text = _dr.Item("_BaseUnitQty").ToString()
 
                             ' An empty or null _BaseUnitID becomes 0 here.
-                            _IntUnitID = CInt(Val(Trim(_dr.Item("_BaseUnitID").ToString())))
-                            radDrpBaseUnit.SelectedValue = _IntUnitID
+                            _BaseUnitID = CInt(Val(Trim(_dr.Item("_BaseUnitID").ToString())))
+                            radDrpBaseUnit.SelectedValue = _BaseUnitID
 
                         End If
                         ' Fields stay locked after a lookup until Edit is pressed.
